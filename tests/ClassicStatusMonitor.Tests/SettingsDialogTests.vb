@@ -1,0 +1,63 @@
+Public Class SettingsDialogTests
+    Implements IDisposable
+
+    Private Shared ReadOnly Registers As String() = {
+        "4209 0x6C43", "4210 0x7361", "4211 0x6973", "4212 0x3163",   ' unit name "Classic1", low byte first
+        "0x5001 0x010A", "0x5002 0x0302",                             ' its address, 10.1.2.3
+        "4114 532", "4115 1204"}
+    Private ReadOnly device As New Device(Registers)
+
+    Public Sub New()
+        Device.PointSettingsAt(device.Port, device.Port)
+        ClassicMain.Show()
+        ClassicSettings.Show()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each form As Form In Application.OpenForms.Cast(Of Form)().Reverse().ToList()
+            form.Close()
+        Next
+        device.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub OkSavesTheSettingsAndAppliesThemToTheMainWindow()
+        ClassicSettings.Clasic1Name_TextBox.Text = "Shed"
+        ClassicSettings.CL1Show_V_In_Check.Checked = True
+        ClassicSettings.CL1Show_Watts_Check.Checked = False
+        ClassicSettings.AddSecondClassic_CheckBox.Checked = True
+        ClassicSettings.C1_UpDate_TimeComboBox.Text = "2"
+        ClassicMain.myTimer1.Interval = 1234
+        ClassicSettings.OK_Button.PerformClick()
+
+        My.Settings.Reload()
+        Assert.Equal("Shed", My.Settings.Classic1Name)
+        Assert.False(My.Settings.CL1Show_Watts_Check)
+        Assert.Equal("Shed", ReadValue1.Classic1_Name)
+        Assert.Equal(device.Port.ToString(), ReadValue1.Classic1_Port)
+        Assert.StartsWith("Shed   IP :  127.0.0.1:" & device.Port & "  , ", ClassicMain.Classic1GroupBox.Text)
+        Assert.True(ClassicMain.C1Data1.Visible And ClassicMain.C1L1.Visible)
+        Assert.False(ClassicMain.C1Data2.Visible Or ClassicMain.C1L2.Visible)
+        Assert.True(ClassicMain.Classic2GroupBox.Visible)
+        Assert.True(ClassicMain.myTimer1.Enabled)
+        Assert.Equal(5000, ClassicMain.myTimer1.Interval)
+        Assert.Equal(120000UI, ReadValue1.UpdateTime)
+    End Sub
+
+    <Fact>
+    Public Sub TestClassic1ShowsTheNameAndAddressThatTheDeviceHolds()
+        ClassicSettings.TestIp1_Button.PerformClick()
+        Assert.Equal("Classic1", ClassicSettings.Clasic1DeviIdLabText.Text)
+        Assert.Equal("10.1.2.3", ClassicSettings.C1DevIPLabelTXT.Text)
+    End Sub
+
+    <Fact>
+    Public Sub TestReadListsTheDeviceRegisters()
+        ClassicSettings.TestPanel_Button1.PerformClick()
+        Assert.Equal("127.0.0.1", TestRead.IP_TextBox.Text)
+        TestRead.Register_TextBox.Text = "4114"
+        TestRead.Count_TextBox.Text = "3"
+        TestRead.Read_Button.PerformClick()
+        Assert.Equal({"4114 = 532", "4115 = 1204", "4116 = 0"}, TestRead.Values_ListBox.Items.Cast(Of String)())
+    End Sub
+End Class
