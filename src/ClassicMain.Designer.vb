@@ -208,13 +208,13 @@ Partial Class ClassicMain
         Me.AUXLabel1.Location = New System.Drawing.Point(216, 14)
         Me.AUXLabel1.Name = "AUXLabel1"
         Me.AUXLabel1.Size = New System.Drawing.Size(128, 14)
-        Me.AUXLabel1.Text = "AUX 1 / AUX 2"
+        Me.AUXLabel1.Text = "AUX 1 / 2"
         '
         'C1L1
         '
         Me.C1L1.Location = New System.Drawing.Point(6, 48)
         Me.C1L1.Name = "C1L1"
-        Me.C1L1.Size = New System.Drawing.Size(66, 14)
+        Me.C1L1.Size = New System.Drawing.Size(68, 14)
         Me.C1L1.Text = "V In"
         '
         'C1Data1
@@ -228,7 +228,7 @@ Partial Class ClassicMain
         '
         Me.C1L2.Location = New System.Drawing.Point(74, 48)
         Me.C1L2.Name = "C1L2"
-        Me.C1L2.Size = New System.Drawing.Size(66, 14)
+        Me.C1L2.Size = New System.Drawing.Size(68, 14)
         Me.C1L2.Text = "Watts"
         '
         'C1Data2
@@ -242,7 +242,7 @@ Partial Class ClassicMain
         '
         Me.C1L3.Location = New System.Drawing.Point(142, 48)
         Me.C1L3.Name = "C1L3"
-        Me.C1L3.Size = New System.Drawing.Size(66, 14)
+        Me.C1L3.Size = New System.Drawing.Size(68, 14)
         Me.C1L3.Text = "A out"
         '
         'C1Data3
@@ -256,7 +256,7 @@ Partial Class ClassicMain
         '
         Me.C1L4.Location = New System.Drawing.Point(210, 48)
         Me.C1L4.Name = "C1L4"
-        Me.C1L4.Size = New System.Drawing.Size(66, 14)
+        Me.C1L4.Size = New System.Drawing.Size(68, 14)
         Me.C1L4.Text = "Kwh Day"
         '
         'C1Data4
@@ -270,7 +270,7 @@ Partial Class ClassicMain
         '
         Me.C1L5.Location = New System.Drawing.Point(278, 48)
         Me.C1L5.Name = "C1L5"
-        Me.C1L5.Size = New System.Drawing.Size(66, 14)
+        Me.C1L5.Size = New System.Drawing.Size(68, 14)
         Me.C1L5.Text = "AmpHours Day"
         '
         'C1Data5
@@ -284,7 +284,7 @@ Partial Class ClassicMain
         '
         Me.C1L6.Location = New System.Drawing.Point(6, 78)
         Me.C1L6.Name = "C1L6"
-        Me.C1L6.Size = New System.Drawing.Size(66, 14)
+        Me.C1L6.Size = New System.Drawing.Size(68, 14)
         Me.C1L6.Text = "Float Time"
         '
         'C1Data6
@@ -312,7 +312,7 @@ Partial Class ClassicMain
         '
         Me.C2LBatv.Location = New System.Drawing.Point(6, 14)
         Me.C2LBatv.Name = "C2LBatv"
-        Me.C2LBatv.Size = New System.Drawing.Size(66, 14)
+        Me.C2LBatv.Size = New System.Drawing.Size(68, 14)
         Me.C2LBatv.Text = "Bat V"
         '
         'C2DatBatVolt
@@ -326,7 +326,7 @@ Partial Class ClassicMain
         '
         Me.Cl2ChrgStatLab.Location = New System.Drawing.Point(74, 14)
         Me.Cl2ChrgStatLab.Name = "Cl2ChrgStatLab"
-        Me.Cl2ChrgStatLab.Size = New System.Drawing.Size(66, 14)
+        Me.Cl2ChrgStatLab.Size = New System.Drawing.Size(68, 14)
         Me.Cl2ChrgStatLab.Text = "Charge State"
         '
         'C2DataChrState
@@ -340,7 +340,7 @@ Partial Class ClassicMain
         '
         Me.C2L1.Location = New System.Drawing.Point(142, 14)
         Me.C2L1.Name = "C2L1"
-        Me.C2L1.Size = New System.Drawing.Size(66, 14)
+        Me.C2L1.Size = New System.Drawing.Size(68, 14)
         Me.C2L1.Text = "V In"
         '
         'C2Data1
@@ -354,7 +354,7 @@ Partial Class ClassicMain
         '
         Me.C2L2.Location = New System.Drawing.Point(210, 14)
         Me.C2L2.Name = "C2L2"
-        Me.C2L2.Size = New System.Drawing.Size(66, 14)
+        Me.C2L2.Size = New System.Drawing.Size(68, 14)
         Me.C2L2.Text = "Watts"
         '
         'C2Data2
@@ -368,7 +368,7 @@ Partial Class ClassicMain
         '
         Me.C2L3.Location = New System.Drawing.Point(278, 14)
         Me.C2L3.Name = "C2L3"
-        Me.C2L3.Size = New System.Drawing.Size(66, 14)
+        Me.C2L3.Size = New System.Drawing.Size(68, 14)
         Me.C2L3.Text = "A out"
         '
         'C2Data3
@@ -382,7 +382,7 @@ Partial Class ClassicMain
         '
         Me.C2L4.Location = New System.Drawing.Point(6, 48)
         Me.C2L4.Name = "C2L4"
-        Me.C2L4.Size = New System.Drawing.Size(66, 14)
+        Me.C2L4.Size = New System.Drawing.Size(68, 14)
         Me.C2L4.Text = "Kwh Day"
         '
         'C2Data4
@@ -396,7 +396,7 @@ Partial Class ClassicMain
         '
         Me.C2L5.Location = New System.Drawing.Point(74, 48)
         Me.C2L5.Name = "C2L5"
-        Me.C2L5.Size = New System.Drawing.Size(66, 14)
+        Me.C2L5.Size = New System.Drawing.Size(68, 14)
         Me.C2L5.Text = "AmpHours Day"
         '
         'C2Data5
@@ -410,7 +410,7 @@ Partial Class ClassicMain
         '
         Me.C2L6.Location = New System.Drawing.Point(142, 48)
         Me.C2L6.Name = "C2L6"
-        Me.C2L6.Size = New System.Drawing.Size(66, 14)
+        Me.C2L6.Size = New System.Drawing.Size(68, 14)
         Me.C2L6.Text = "Float Time"
         '
         'C2Data6
@@ -424,7 +424,7 @@ Partial Class ClassicMain
         '
         Me.C2L7.Location = New System.Drawing.Point(210, 48)
         Me.C2L7.Name = "C2L7"
-        Me.C2L7.Size = New System.Drawing.Size(66, 14)
+        Me.C2L7.Size = New System.Drawing.Size(68, 14)
         Me.C2L7.Text = "Temp Bat"
         '
         'C2Data7
@@ -438,8 +438,8 @@ Partial Class ClassicMain
         '
         Me.AUXC2Label.Location = New System.Drawing.Point(278, 48)
         Me.AUXC2Label.Name = "AUXC2Label"
-        Me.AUXC2Label.Size = New System.Drawing.Size(66, 14)
-        Me.AUXC2Label.Text = "AUX 1 / AUX 2"
+        Me.AUXC2Label.Size = New System.Drawing.Size(68, 14)
+        Me.AUXC2Label.Text = "AUX 1 / 2"
         '
         'ExceptionMessageTextLabel
         '
@@ -471,8 +471,7 @@ Partial Class ClassicMain
         '
         'ClassicMain
         '
-        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.ClientSize = New System.Drawing.Size(713, 135)
         Me.Controls.Add(Me.Settings_Button)
         Me.Controls.Add(Me.ExceptionMessageTextLabel)

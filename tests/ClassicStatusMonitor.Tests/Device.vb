@@ -11,9 +11,9 @@ Friend Class Device
     Implements IDisposable
     Public ReadOnly Port As Integer
     Private ReadOnly server As Process
+    Private ReadOnly file As String = Path.GetTempFileName()
 
     Public Sub New(ByVal lines As String(), Optional ByVal port As Integer = 0)
-        Dim file As String = Path.GetTempFileName()
         IO.File.WriteAllLines(file, lines)
         If port = 0 Then
             Dim probe As New TcpListener(System.Net.IPAddress.Loopback, 0)
@@ -40,7 +40,8 @@ Friend Class Device
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        server.Kill()
+        If Not server.HasExited Then server.Kill()
         server.WaitForExit()
+        IO.File.Delete(file)
     End Sub
 End Class

@@ -33,6 +33,7 @@ Public Class SettingsDialogTests
         My.Settings.Reload()
         Assert.Equal("Shed", My.Settings.Classic1Name)
         Assert.False(My.Settings.CL1Show_Watts_Check)
+        Assert.Equal("00000000", My.Settings.Classic1Ser)     ' a setting that nothing set keeps its default
         Assert.Equal("Shed", ReadValue1.Classic1_Name)
         Assert.Equal(device.Port.ToString(), ReadValue1.Classic1_Port)
         Assert.StartsWith("Shed   IP :  127.0.0.1:" & device.Port & "  , ", ClassicMain.Classic1GroupBox.Text)
