@@ -5,10 +5,10 @@ Public Class SettingsDialogTests
         "4209 0x6C43", "4210 0x7361", "4211 0x6973", "4212 0x3163",   ' unit name "Classic1", low byte first
         "0x5001 0x010A", "0x5002 0x0302",                             ' its address, 10.1.2.3
         "4114 532", "4115 1204"}
-    Private ReadOnly device As New Device(Registers)
+    Private ReadOnly classic As New Device(Registers)
 
     Public Sub New()
-        Device.PointSettingsAt(device.Port, device.Port)
+        Device.PointSettingsAt(classic.Port, classic.Port)
         ClassicMain.Show()
         ClassicSettings.Show()
     End Sub
@@ -17,7 +17,7 @@ Public Class SettingsDialogTests
         For Each form As Form In Application.OpenForms.Cast(Of Form)().Reverse().ToList()
             form.Close()
         Next
-        device.Dispose()
+        classic.Dispose()
     End Sub
 
     <Fact>
@@ -35,14 +35,27 @@ Public Class SettingsDialogTests
         Assert.False(My.Settings.CL1Show_Watts_Check)
         Assert.Equal("00000000", My.Settings.Classic1Ser)     ' a setting that nothing set keeps its default
         Assert.Equal("Shed", ReadValue1.Classic1_Name)
-        Assert.Equal(device.Port.ToString(), ReadValue1.Classic1_Port)
-        Assert.StartsWith("Shed   IP :  127.0.0.1:" & device.Port & "  , ", ClassicMain.Classic1GroupBox.Text)
+        Assert.Equal(classic.Port.ToString(), ReadValue1.Classic1_Port)
+        Assert.StartsWith("Shed   IP :  127.0.0.1:" & classic.Port & "  , ", ClassicMain.Classic1GroupBox.Text)
         Assert.True(ClassicMain.C1Data1.Visible And ClassicMain.C1L1.Visible)
         Assert.False(ClassicMain.C1Data2.Visible Or ClassicMain.C1L2.Visible)
         Assert.True(ClassicMain.Classic2GroupBox.Visible)
         Assert.True(ClassicMain.myTimer1.Enabled)
         Assert.Equal(5000, ClassicMain.myTimer1.Interval)
         Assert.Equal(120000UI, ReadValue1.UpdateTime)
+    End Sub
+
+    <Fact>
+    Public Sub TheDialogStopsPollingWhileOpenAndCancelAppliesNothing()
+        ClassicSettings.Close()
+        My.Settings.AddSecondClassic_check = True
+        ClassicSettings.Show()
+        Assert.False(ClassicMain.myTimer1.Enabled)
+        Assert.True(ClassicSettings.AddSecondClassic_CheckBox.Checked And ClassicSettings.Classic2_GroupBox.Visible)
+        ClassicSettings.Clasic1Name_TextBox.Text = "Cancelled"
+        ClassicSettings.Cancel_Button.PerformClick()
+        Assert.True(ClassicMain.myTimer1.Enabled)
+        Assert.DoesNotContain("Cancelled", ClassicMain.Classic1GroupBox.Text)
     End Sub
 
     <Fact>
@@ -60,5 +73,8 @@ Public Class SettingsDialogTests
         TestRead.Count_TextBox.Text = "3"
         TestRead.Read_Button.PerformClick()
         Assert.Equal({"4114 = 532", "4115 = 1204", "4116 = 0"}, TestRead.Values_ListBox.Items.Cast(Of String)())
+        classic.Dispose()
+        TestRead.Read_Button.PerformClick()
+        Assert.Contains("Refused Connection On Port :" & classic.Port, TestRead.ExceptionMessage_Label.Text)
     End Sub
 End Class
