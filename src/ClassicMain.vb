@@ -7,39 +7,9 @@ Public Class ClassicMain
     Private Sub ClassicMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Me.Location = My.Settings.MyMainFormLocation
         Me.Size = My.Settings.MyMainFormSize
-        ReadValue1.Classic1_Ip = My.Settings.Classic1IP
-        ReadValue1.Classic1_Port = My.Settings.Classic1Port
-        ReadValue1.Classic1_Name = My.Settings.Classic1Name
-        ReadValue1.C1Con_TimeOut = My.Settings.C1ConTimeOut
-        ReadValue1.C1UpDate_Time = My.Settings.C1UpDateTime
-        ReadValue1.Classic2_Ip = My.Settings.Classic2IP
-        ReadValue1.Classic2_Port = My.Settings.Classic2Port
-        ReadValue1.Classic2_Name = My.Settings.Classic2Name
-        ReadValue1.C2Con_TimeOut = My.Settings.C2ConTimeOut
-        ReadValue1.UpdateTime = My.Settings.C1UpDateTime * 60000
-        Classic1GroupBox.Text = ReadValue1.Classic1_Name + "   IP :  " + ReadValue1.Classic1_Ip + ":" + ReadValue1.Classic1_Port + "  , " + TimeOfDay.ToShortTimeString
-        Classic2GroupBox.Text = ReadValue1.Classic2_Name + "   IP :  " + ReadValue1.Classic2_Ip + ":" + ReadValue1.Classic2_Port + "  , " + TimeOfDay.ToShortTimeString
+        ClassicSettings.ApplySettings()
         Classic2GroupBox.Visible = My.Settings.AddSecondClassic_check
-        ' The same choices as the settings dialog's OK applies.
-        C1Data1.Visible = My.Settings.CL1Show_V_In_Check : C1L1.Visible = My.Settings.CL1Show_V_In_Check
-        C1Data2.Visible = My.Settings.CL1Show_Watts_Check : C1L2.Visible = My.Settings.CL1Show_Watts_Check
-        C1Data3.Visible = My.Settings.Cl1Show_A_out_Check : C1L3.Visible = My.Settings.Cl1Show_A_out_Check
-        C1Data4.Visible = My.Settings.CL1Show_KwhDay_Check : C1L4.Visible = My.Settings.CL1Show_KwhDay_Check
-        C1Data5.Visible = My.Settings.CL1AmpHours_Day_Check : C1L5.Visible = My.Settings.CL1AmpHours_Day_Check
-        ChargeStateLabel.Visible = My.Settings.CL1Charge_Status_Check
-        CL1AUG_TableLayoutPa.Visible = My.Settings.CL1AUX_Check : AUXLabel1.Visible = My.Settings.CL1AUX_Check
-        C1Data6.Visible = My.Settings.CL1Float_Time_Check : C1L6.Visible = My.Settings.CL1Float_Time_Check
-        C1Data8.Visible = My.Settings.CL18_Unused_Check : TotWattsBox.Visible = My.Settings.CL18_Unused_Check
-        C2DatBatVolt.Visible = My.Settings.CL2Show_V_Bat_Check : C2LBatv.Visible = My.Settings.CL2Show_V_Bat_Check
-        C2DataChrState.Visible = My.Settings.CL2Charge_Status_Check : Cl2ChrgStatLab.Visible = My.Settings.CL2Charge_Status_Check
-        C2Data1.Visible = My.Settings.CL2Show_V_In_Check : C2L1.Visible = My.Settings.CL2Show_V_In_Check
-        C2Data2.Visible = My.Settings.CL2Show_Watts_Check : C2L2.Visible = My.Settings.CL2Show_Watts_Check
-        C2Data3.Visible = My.Settings.Cl2Show_A_out_Check : C2L3.Visible = My.Settings.Cl2Show_A_out_Check
-        C2Data4.Visible = My.Settings.CL2Show_KwhDay_Check : C2L4.Visible = My.Settings.CL2Show_KwhDay_Check
-        C2Data5.Visible = My.Settings.CL2AmpHours_Day_Check : C2L5.Visible = My.Settings.CL2AmpHours_Day_Check
-        CL2AUG_TableLayoutPanelTableLayoutPanel.Visible = My.Settings.CL2AUX_Check : AUXC2Label.Visible = My.Settings.CL2AUX_Check
-        C2Data6.Visible = My.Settings.CL2Float_Time_Check : C2L6.Visible = My.Settings.CL2Float_Time_Check
-        C2Data7.Visible = My.Settings.CL2_TempBat_Checked : C2L7.Visible = My.Settings.CL2_TempBat_Checked
+        ReadValue1.UpdateTime = My.Settings.C1UpDateTime * 60000
         myTimer1.Interval = 5000
         myTimer1.Start()
     End Sub

@@ -9,37 +9,9 @@ Public Class ClassicSettings
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
         ' The bindings use OnPropertyChanged, so My.Settings already holds the edited values
-        ' before this point. Save writes them to disk, and the lines below copy them into
+        ' before this point. Save writes them to disk, and ApplySettings copies them into
         ' ReadValue1.
         Call My.Settings.Save()
-        ReadValue1.Classic1_Ip = My.Settings.Classic1IP
-        ReadValue1.Classic1_Port = My.Settings.Classic1Port
-        ReadValue1.Classic1_Name = My.Settings.Classic1Name
-        ReadValue1.C1Con_TimeOut = My.Settings.C1ConTimeOut
-        ReadValue1.C1UpDate_Time = My.Settings.C1UpDateTime
-
-        ReadValue1.Classic2_Ip = My.Settings.Classic2IP
-        ReadValue1.Classic2_Port = My.Settings.Classic2Port
-        ReadValue1.Classic2_Name = My.Settings.Classic2Name
-        ReadValue1.C2Con_TimeOut = My.Settings.C2ConTimeOut
-        ' The caption looks like "Name   IP :  host:port  , 3:15 PM". The time is when OK was
-        ' pressed, not when data was last read.
-        ClassicMain.Classic1GroupBox.Text = ReadValue1.Classic1_Name + "   IP :  " + ReadValue1.Classic1_Ip + ":" + ReadValue1.Classic1_Port + "  , " + TimeOfDay.ToShortTimeString
-        '
-        '  Set the visability of Data Boxes
-        '
-        If My.Settings.CL1Show_V_In_Check = True Then ClassicMain.C1Data1.Visible = True : ClassicMain.C1L1.Visible = True Else ClassicMain.C1Data1.Visible = False : ClassicMain.C1L1.Visible = False
-        If My.Settings.CL1Show_Watts_Check = True Then ClassicMain.C1Data2.Visible = True : ClassicMain.C1L2.Visible = True Else ClassicMain.C1Data2.Visible = False : ClassicMain.C1L2.Visible = False
-        If My.Settings.Cl1Show_A_out_Check = True Then ClassicMain.C1Data3.Visible = True : ClassicMain.C1L3.Visible = True Else ClassicMain.C1Data3.Visible = False : ClassicMain.C1L3.Visible = False
-        If My.Settings.CL1Show_KwhDay_Check = True Then ClassicMain.C1Data4.Visible = True : ClassicMain.C1L4.Visible = True Else ClassicMain.C1Data4.Visible = False : ClassicMain.C1L4.Visible = False
-        If My.Settings.CL1AmpHours_Day_Check = True Then ClassicMain.C1Data5.Visible = True : ClassicMain.C1L5.Visible = True Else ClassicMain.C1Data5.Visible = False : ClassicMain.C1L5.Visible = False
-        If My.Settings.CL1Charge_Status_Check = True Then ClassicMain.ChargeStateLabel.Visible = True Else ClassicMain.ChargeStateLabel.Visible = False
-        If My.Settings.CL1AUX_Check = True Then ClassicMain.CL1AUG_TableLayoutPa.Visible = True : ClassicMain.AUXLabel1.Visible = True Else ClassicMain.CL1AUG_TableLayoutPa.Visible = False : ClassicMain.AUXLabel1.Visible = False
-        If My.Settings.CL1Float_Time_Check = True Then ClassicMain.C1Data6.Visible = True : ClassicMain.C1L6.Visible = True Else ClassicMain.C1Data6.Visible = False : ClassicMain.C1L6.Visible = False
-
-        ' CL18_Unused_Check controls the total-watts box, matching its "Show_Total Watts" caption.
-        If My.Settings.CL18_Unused_Check = True Then ClassicMain.C1Data8.Visible = True : ClassicMain.TotWattsBox.Visible = True Else ClassicMain.C1Data8.Visible = False : ClassicMain.TotWattsBox.Visible = False
-
         ' This reads the checkbox itself and mirrors it into AddSecondClassic_check, a different
         ' setting name from the one the checkbox is bound to.
         If Me.AddSecondClassic_CheckBox.Checked = True Then
@@ -49,21 +21,7 @@ Public Class ClassicSettings
             ClassicMain.Classic2GroupBox.Visible = False
             My.Settings.AddSecondClassic_check = False
         End If
-        ' The second caption is set even when its group box is hidden.
-        ClassicMain.Classic2GroupBox.Text = ReadValue1.Classic2_Name + "   IP :  " + ReadValue1.Classic2_Ip + ":" + ReadValue1.Classic2_Port + "  , " + TimeOfDay.ToShortTimeString
-
-        If My.Settings.CL2Show_V_Bat_Check = True Then ClassicMain.C2LBatv.Visible = True : ClassicMain.C2DatBatVolt.Visible = True Else ClassicMain.C2LBatv.Visible = False : ClassicMain.C2DatBatVolt.Visible = False
-        If My.Settings.CL2Charge_Status_Check = True Then ClassicMain.C2DataChrState.Visible = True : ClassicMain.Cl2ChrgStatLab.Visible = True Else ClassicMain.C2DataChrState.Visible = False : ClassicMain.Cl2ChrgStatLab.Visible = False
-        If My.Settings.CL2Show_V_In_Check = True Then ClassicMain.C2Data1.Visible = True : ClassicMain.C2L1.Visible = True Else ClassicMain.C2Data1.Visible = False : ClassicMain.C2L1.Visible = False
-        If My.Settings.CL2Show_Watts_Check = True Then ClassicMain.C2Data2.Visible = True : ClassicMain.C2L2.Visible = True Else ClassicMain.C2Data2.Visible = False : ClassicMain.C2L2.Visible = False
-        If My.Settings.Cl2Show_A_out_Check = True Then ClassicMain.C2Data3.Visible = True : ClassicMain.C2L3.Visible = True Else ClassicMain.C2Data3.Visible = False : ClassicMain.C2L3.Visible = False
-        If My.Settings.CL2Show_KwhDay_Check = True Then ClassicMain.C2Data4.Visible = True : ClassicMain.C2L4.Visible = True Else ClassicMain.C2Data4.Visible = False : ClassicMain.C2L4.Visible = False
-        If My.Settings.CL2AmpHours_Day_Check = True Then ClassicMain.C2Data5.Visible = True : ClassicMain.C2L5.Visible = True Else ClassicMain.C2Data5.Visible = False : ClassicMain.C2L5.Visible = False
-
-        If My.Settings.CL2AUX_Check = True Then ClassicMain.CL2AUG_TableLayoutPanelTableLayoutPanel.Visible = True : ClassicMain.AUXC2Label.Visible = True Else ClassicMain.CL2AUG_TableLayoutPanelTableLayoutPanel.Visible = False : ClassicMain.AUXC2Label.Visible = False
-
-        If My.Settings.CL2Float_Time_Check = True Then ClassicMain.C2Data6.Visible = True : ClassicMain.C2L6.Visible = True Else ClassicMain.C2Data6.Visible = False : ClassicMain.C2L6.Visible = False
-        If My.Settings.CL2_TempBat_Checked = True Then ClassicMain.C2Data7.Visible = True : ClassicMain.C2L7.Visible = True Else ClassicMain.C2Data7.Visible = False : ClassicMain.C2L7.Visible = False
+        ApplySettings()
 
         ' Every reading is blanked, hidden ones too, so the main screen stays empty until the next
         ' read.
@@ -92,6 +50,56 @@ Public Class ClassicSettings
 
     End Sub
 
+
+    ''' <summary>
+    ''' Copies the saved settings into ReadValue1 and applies them to the main window's captions
+    ''' and readings. OK and the main window's Load both run it.
+    ''' </summary>
+    Friend Shared Sub ApplySettings()
+        ReadValue1.Classic1_Ip = My.Settings.Classic1IP
+        ReadValue1.Classic1_Port = My.Settings.Classic1Port
+        ReadValue1.Classic1_Name = My.Settings.Classic1Name
+        ReadValue1.C1Con_TimeOut = My.Settings.C1ConTimeOut
+        ReadValue1.C1UpDate_Time = My.Settings.C1UpDateTime
+
+        ReadValue1.Classic2_Ip = My.Settings.Classic2IP
+        ReadValue1.Classic2_Port = My.Settings.Classic2Port
+        ReadValue1.Classic2_Name = My.Settings.Classic2Name
+        ReadValue1.C2Con_TimeOut = My.Settings.C2ConTimeOut
+        ' The caption looks like "Name   IP :  host:port  , 3:15 PM". The time is when the
+        ' settings were applied, not when data was last read.
+        ClassicMain.Classic1GroupBox.Text = ReadValue1.Classic1_Name + "   IP :  " + ReadValue1.Classic1_Ip + ":" + ReadValue1.Classic1_Port + "  , " + TimeOfDay.ToShortTimeString
+        '
+        '  Set the visability of Data Boxes
+        '
+        If My.Settings.CL1Show_V_In_Check = True Then ClassicMain.C1Data1.Visible = True : ClassicMain.C1L1.Visible = True Else ClassicMain.C1Data1.Visible = False : ClassicMain.C1L1.Visible = False
+        If My.Settings.CL1Show_Watts_Check = True Then ClassicMain.C1Data2.Visible = True : ClassicMain.C1L2.Visible = True Else ClassicMain.C1Data2.Visible = False : ClassicMain.C1L2.Visible = False
+        If My.Settings.Cl1Show_A_out_Check = True Then ClassicMain.C1Data3.Visible = True : ClassicMain.C1L3.Visible = True Else ClassicMain.C1Data3.Visible = False : ClassicMain.C1L3.Visible = False
+        If My.Settings.CL1Show_KwhDay_Check = True Then ClassicMain.C1Data4.Visible = True : ClassicMain.C1L4.Visible = True Else ClassicMain.C1Data4.Visible = False : ClassicMain.C1L4.Visible = False
+        If My.Settings.CL1AmpHours_Day_Check = True Then ClassicMain.C1Data5.Visible = True : ClassicMain.C1L5.Visible = True Else ClassicMain.C1Data5.Visible = False : ClassicMain.C1L5.Visible = False
+        If My.Settings.CL1Charge_Status_Check = True Then ClassicMain.ChargeStateLabel.Visible = True Else ClassicMain.ChargeStateLabel.Visible = False
+        If My.Settings.CL1AUX_Check = True Then ClassicMain.CL1AUG_TableLayoutPa.Visible = True : ClassicMain.AUXLabel1.Visible = True Else ClassicMain.CL1AUG_TableLayoutPa.Visible = False : ClassicMain.AUXLabel1.Visible = False
+        If My.Settings.CL1Float_Time_Check = True Then ClassicMain.C1Data6.Visible = True : ClassicMain.C1L6.Visible = True Else ClassicMain.C1Data6.Visible = False : ClassicMain.C1L6.Visible = False
+
+        ' CL18_Unused_Check controls the total-watts box, matching its "Show_Total Watts" caption.
+        If My.Settings.CL18_Unused_Check = True Then ClassicMain.C1Data8.Visible = True : ClassicMain.TotWattsBox.Visible = True Else ClassicMain.C1Data8.Visible = False : ClassicMain.TotWattsBox.Visible = False
+
+        ' The second caption is set even when its group box is hidden.
+        ClassicMain.Classic2GroupBox.Text = ReadValue1.Classic2_Name + "   IP :  " + ReadValue1.Classic2_Ip + ":" + ReadValue1.Classic2_Port + "  , " + TimeOfDay.ToShortTimeString
+
+        If My.Settings.CL2Show_V_Bat_Check = True Then ClassicMain.C2LBatv.Visible = True : ClassicMain.C2DatBatVolt.Visible = True Else ClassicMain.C2LBatv.Visible = False : ClassicMain.C2DatBatVolt.Visible = False
+        If My.Settings.CL2Charge_Status_Check = True Then ClassicMain.C2DataChrState.Visible = True : ClassicMain.Cl2ChrgStatLab.Visible = True Else ClassicMain.C2DataChrState.Visible = False : ClassicMain.Cl2ChrgStatLab.Visible = False
+        If My.Settings.CL2Show_V_In_Check = True Then ClassicMain.C2Data1.Visible = True : ClassicMain.C2L1.Visible = True Else ClassicMain.C2Data1.Visible = False : ClassicMain.C2L1.Visible = False
+        If My.Settings.CL2Show_Watts_Check = True Then ClassicMain.C2Data2.Visible = True : ClassicMain.C2L2.Visible = True Else ClassicMain.C2Data2.Visible = False : ClassicMain.C2L2.Visible = False
+        If My.Settings.Cl2Show_A_out_Check = True Then ClassicMain.C2Data3.Visible = True : ClassicMain.C2L3.Visible = True Else ClassicMain.C2Data3.Visible = False : ClassicMain.C2L3.Visible = False
+        If My.Settings.CL2Show_KwhDay_Check = True Then ClassicMain.C2Data4.Visible = True : ClassicMain.C2L4.Visible = True Else ClassicMain.C2Data4.Visible = False : ClassicMain.C2L4.Visible = False
+        If My.Settings.CL2AmpHours_Day_Check = True Then ClassicMain.C2Data5.Visible = True : ClassicMain.C2L5.Visible = True Else ClassicMain.C2Data5.Visible = False : ClassicMain.C2L5.Visible = False
+
+        If My.Settings.CL2AUX_Check = True Then ClassicMain.CL2AUG_TableLayoutPanelTableLayoutPanel.Visible = True : ClassicMain.AUXC2Label.Visible = True Else ClassicMain.CL2AUG_TableLayoutPanelTableLayoutPanel.Visible = False : ClassicMain.AUXC2Label.Visible = False
+
+        If My.Settings.CL2Float_Time_Check = True Then ClassicMain.C2Data6.Visible = True : ClassicMain.C2L6.Visible = True Else ClassicMain.C2Data6.Visible = False : ClassicMain.C2L6.Visible = False
+        If My.Settings.CL2_TempBat_Checked = True Then ClassicMain.C2Data7.Visible = True : ClassicMain.C2L7.Visible = True Else ClassicMain.C2Data7.Visible = False : ClassicMain.C2L7.Visible = False
+    End Sub
 
     ''' <summary>
     ''' This runs on every close path, including OK, Cancel and the window's close box. It restarts
