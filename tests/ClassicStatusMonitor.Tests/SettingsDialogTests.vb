@@ -52,6 +52,8 @@ Public Class SettingsDialogTests
         ClassicSettings.Show()
         Assert.False(ClassicMain.myTimer1.Enabled)
         Assert.True(ClassicSettings.AddSecondClassic_CheckBox.Checked And ClassicSettings.Classic2_GroupBox.Visible)
+        Assert.All({ClassicSettings.OK_Button, ClassicSettings.C1_UpDate_TimeComboBox, ClassicSettings.TestPanel_Button1},
+                   Sub(c) Assert.True(ClassicSettings.ClientRectangle.Contains(ClassicSettings.RectangleToClient(c.RectangleToScreen(c.ClientRectangle))), c.Name & " is out of view"))
         ClassicSettings.Clasic1Name_TextBox.Text = "Cancelled"
         ClassicSettings.Cancel_Button.PerformClick()
         Assert.True(ClassicMain.myTimer1.Enabled)
