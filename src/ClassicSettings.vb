@@ -1,7 +1,10 @@
 Public Class ClassicSettings
     Private Sub Cancel_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel_Button.Click
-        ' Cancel skips Save and the copies into ReadValue1. It does not undo values the bindings
-        ' already wrote into My.Settings in memory.
+        ' Cancel skips Save. Reload drops what the bindings and the handlers below already wrote
+        ' into My.Settings, and ApplySettings puts the saved values back into ReadValue1.
+        My.Settings.Reload()
+        ApplySettings()
+        ClassicMain.Classic2GroupBox.Visible = My.Settings.AddSecondClassic_check
         Me.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.Close()
     End Sub
@@ -192,7 +195,7 @@ Public Class ClassicSettings
     End Sub
 
     Private Sub C1ConTimeOutComboBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C1ConTimeOutComboBox.SelectedIndexChanged
-        ' This applies the timeout to ReadValue1 at once, before OK. Cancel does not roll it back.
+        ' This applies the timeout to ReadValue1 at once, before OK. Cancel rolls it back.
         ReadValue1.C1Con_TimeOut = Me.C1ConTimeOutComboBox.Text
     End Sub
 

@@ -55,8 +55,10 @@ Module ReadValue1
     Friend Function ReadRegisterValues(ByVal Register As Integer, ByVal NumbOf As Integer)
         Try
             ' Clearing to 151 zeros first means a failed read leaves zeros here rather than the
-            ' previous values. GetIdName then builds its name from these zeros.
+            ' previous values. GetIdName then builds its name from these zeros, and GetUnitIp its
+            ' address from the 10 zeros in responseDataB.
             ReDim ReturnedRegisters(150)
+            ReDim responseDataB(9)
             tcpClient = New TcpClient(ipAddress, tcpPort)
             If tcpClient.Connected = True Then
                 Dim master = ModbusIpMaster.CreateIp(tcpClient)
@@ -129,7 +131,9 @@ Module ReadValue1
             ExceptionMessage = "Error ArgumentNullException occurred" & ex.ToString
         Catch ex As Exception
             ExceptionMessage = "Error Exception occurred" & ex.ToString
-
+        Finally
+            ' A read that fails after the connection opened closes it too.
+            If tcpClient IsNot Nothing Then tcpClient.Close()
         End Try
         ClassicMain.ExceptionMessageTextLabel.Text = ExceptionMessage
         Return Data0
@@ -156,8 +160,7 @@ Module ReadValue1
         Return Char_Id
     End Function
     ''' <summary>
-    ''' Must follow a ReadRegisterValues call that got past its reads, since only that sets
-    ''' responseDataB.
+    ''' Must follow a ReadRegisterValues call, which sets responseDataB: zeros when it failed.
     ''' </summary>
     Friend Function GetUnitIp(ByVal RegisterValue As Integer) As String
         Dim LowByte As String = ""

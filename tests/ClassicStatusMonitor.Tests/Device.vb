@@ -28,7 +28,8 @@ Friend Class Device
     End Sub
 
     ''' <summary>
-    ''' Points both Classics at this machine, on ports that the tests choose, before anything polls.
+    ''' Points both Classics at this machine, on ports that the tests choose, and saves that before
+    ''' anything polls.
     ''' </summary>
     Public Shared Sub PointSettingsAt(ByVal port1 As Integer, ByVal port2 As Integer)
         My.Settings.Classic1IP = "127.0.0.1"
@@ -37,6 +38,7 @@ Friend Class Device
         My.Settings.Classic2Port = port2
         ReadValue1.ipAddress = "127.0.0.1"
         ReadValue1.tcpPort = port1
+        My.Settings.Save()
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose

@@ -49,15 +49,23 @@ Public Class SettingsDialogTests
     Public Sub TheDialogStopsPollingWhileOpenAndCancelAppliesNothing()
         ClassicSettings.Close()
         My.Settings.AddSecondClassic_check = True
+        My.Settings.Save()
+        Dim saved As String() = {My.Settings.C1UpDateTime, My.Settings.C1ConTimeOut}
         ClassicSettings.Show()
         Assert.False(ClassicMain.myTimer1.Enabled)
         Assert.True(ClassicSettings.AddSecondClassic_CheckBox.Checked And ClassicSettings.Classic2_GroupBox.Visible)
         Assert.All({ClassicSettings.OK_Button, ClassicSettings.C1_UpDate_TimeComboBox, ClassicSettings.TestPanel_Button1},
                    Sub(c) Assert.True(ClassicSettings.ClientRectangle.Contains(ClassicSettings.RectangleToClient(c.RectangleToScreen(c.ClientRectangle))), c.Name & " is out of view"))
         ClassicSettings.Clasic1Name_TextBox.Text = "Cancelled"
+        ClassicSettings.AddSecondClassic_CheckBox.Checked = False
+        ClassicSettings.C1_UpDate_TimeComboBox.Text = "30"
+        ClassicSettings.C1ConTimeOutComboBox.SelectedIndex = 8
         ClassicSettings.Cancel_Button.PerformClick()
         Assert.True(ClassicMain.myTimer1.Enabled)
         Assert.DoesNotContain("Cancelled", ClassicMain.Classic1GroupBox.Text)
+        Assert.True(My.Settings.AddSecondClassic_check And ClassicMain.Classic2GroupBox.Visible)
+        Assert.Equal(saved, {My.Settings.C1UpDateTime, ReadValue1.C1Con_TimeOut})
+        Assert.Equal(CUInt(saved(0) * 60000), ReadValue1.UpdateTime)
     End Sub
 
     <Fact>
@@ -65,6 +73,9 @@ Public Class SettingsDialogTests
         ClassicSettings.TestIp1_Button.PerformClick()
         Assert.Equal("Classic1", ClassicSettings.Clasic1DeviIdLabText.Text)
         Assert.Equal("10.1.2.3", ClassicSettings.C1DevIPLabelTXT.Text)
+        classic.Dispose()
+        ClassicSettings.TestIp1_Button.PerformClick()
+        Assert.Equal("0.0.0.0", ClassicSettings.C1DevIPLabelTXT.Text)
     End Sub
 
     <Fact>
@@ -72,6 +83,8 @@ Public Class SettingsDialogTests
         ClassicSettings.TestPanel_Button1.PerformClick()
         Assert.Equal("127.0.0.1", TestRead.IP_TextBox.Text)
         TestRead.Register_TextBox.Text = "4114"
+        TestRead.Count_TextBox.Text = "0"           ' fails once connected, which must not hold the device
+        TestRead.Read_Button.PerformClick()
         TestRead.Count_TextBox.Text = "3"
         TestRead.Read_Button.PerformClick()
         Assert.Equal({"4114 = 532", "4115 = 1204", "4116 = 0"}, TestRead.Values_ListBox.Items.Cast(Of String)())
