@@ -8,7 +8,6 @@ Public Class ClassicMain
         Me.Location = My.Settings.MyMainFormLocation
         Me.Size = My.Settings.MyMainFormSize
         ClassicSettings.ApplySettings()
-        Classic2GroupBox.Visible = My.Settings.AddSecondClassic_check
         ReadValue1.UpdateTime = My.Settings.C1UpDateTime * 60000
         myTimer1.Interval = 5000
         myTimer1.Start()

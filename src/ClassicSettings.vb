@@ -4,7 +4,6 @@ Public Class ClassicSettings
         ' into My.Settings, and ApplySettings puts the saved values back into ReadValue1.
         My.Settings.Reload()
         ApplySettings()
-        ClassicMain.Classic2GroupBox.Visible = My.Settings.AddSecondClassic_check
         Me.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.Close()
     End Sub
@@ -55,8 +54,8 @@ Public Class ClassicSettings
 
 
     ''' <summary>
-    ''' Copies the saved settings into ReadValue1 and applies them to the main window's captions
-    ''' and readings. OK and the main window's Load both run it.
+    ''' Copies the saved settings into ReadValue1 and applies them to the main window's captions,
+    ''' readings and second Classic. OK, Cancel and the main window's Load run it.
     ''' </summary>
     Friend Shared Sub ApplySettings()
         ReadValue1.Classic1_Ip = My.Settings.Classic1IP
@@ -87,6 +86,7 @@ Public Class ClassicSettings
         ' CL18_Unused_Check controls the total-watts box, matching its "Show_Total Watts" caption.
         If My.Settings.CL18_Unused_Check = True Then ClassicMain.C1Data8.Visible = True : ClassicMain.TotWattsBox.Visible = True Else ClassicMain.C1Data8.Visible = False : ClassicMain.TotWattsBox.Visible = False
 
+        ClassicMain.Classic2GroupBox.Visible = My.Settings.AddSecondClassic_check
         ' The second caption is set even when its group box is hidden.
         ClassicMain.Classic2GroupBox.Text = ReadValue1.Classic2_Name + "   IP :  " + ReadValue1.Classic2_Ip + ":" + ReadValue1.Classic2_Port + "  , " + TimeOfDay.ToShortTimeString
 
