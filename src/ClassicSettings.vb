@@ -109,13 +109,9 @@ Public Class ClassicSettings
     ''' the main timer that Load stopped.
     ''' </summary>
     Private Sub ClassicSettings_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Dim _Time1 As Double
-        Dim _Time As Double
-        _Time1 = My.Settings.C1UpDateTime
         ' C1UpDateTime is in minutes (the "In Min" label), so multiplying by 60000 gives
         ' milliseconds. For example, 0.5 gives 30000 and 2 gives 120000.
-        _Time = _Time1 * 60000
-        ReadValue1.UpdateTime = _Time
+        ReadValue1.UpdateTime = My.Settings.C1UpDateTime * 60000
         ' The timer always restarts at 5000 ms here. The chosen refresh period goes only into
         ' ReadValue1.UpdateTime, not into the timer interval.
         ClassicMain.myTimer1.Interval = 5000
@@ -175,19 +171,15 @@ Public Class ClassicSettings
         ' This overwrites ReadValue1's shared ipAddress and tcpPort with the values under test.
         ReadValue1.ipAddress = Classic1IP_TextBox.Text
         ReadValue1.tcpPort = Classic1Port_TextBox.Text
-        Dim result As String = ReadValue1.GetIdName(1)
-        Clasic1DeviIdLabText.Text = result
-        Dim result2 As String = ReadValue1.GetUnitIp(1)
-        C1DevIPLabelTXT.Text = result2
+        Clasic1DeviIdLabText.Text = ReadValue1.GetIdName(1)
+        C1DevIPLabelTXT.Text = ReadValue1.GetUnitIp(1)
     End Sub
 
     Private Sub TestIp2_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TestIp2_Button.Click
         ReadValue1.ipAddress = Classic2IP_TextBox.Text
         ReadValue1.tcpPort = Classic2Port_TextBox.Text
-        Dim result As String = ReadValue1.GetIdName(2)
-        Clasic2DeviIdLabText.Text = result
-        Dim result2 As String = ReadValue1.GetUnitIp(2)
-        C2DevIPLabelTXT.Text = result2
+        Clasic2DeviIdLabText.Text = ReadValue1.GetIdName(2)
+        C2DevIPLabelTXT.Text = ReadValue1.GetUnitIp(2)
     End Sub
 
     Private Sub C2ConTimeOutComboBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C2ConTimeOutComboBox.SelectedIndexChanged

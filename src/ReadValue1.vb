@@ -4,16 +4,16 @@ Imports System
 Imports Modbus.Device
 Imports Modbus
 Module ReadValue1
-    Public UpdateTime As UInteger = UInteger.Parse("80000")
-    Public Data0 As UShort = UInteger.Parse("0")
+    Public UpdateTime As UInteger = 80000
+    Public Data0 As UShort = 0
     ' need this because when cannot connect to Classic we still try and display Value. 
     ' Problems arise when protectedMemLocat is less than 15.  In this case when Classic cannot be reached
     ' Data0 remembers the memory from last valid Read and sets ProtectedMemLocat to that memory address.
-    Public Data1 As UShort = UInteger.Parse("0")
-    Public Data2 As UShort = UInteger.Parse("0")
-    Public Data3 As UShort = UInteger.Parse("0")
-    Public Data4 As UShort = UInteger.Parse("0")
-    Public Data5 As UShort = UInteger.Parse("0")
+    Public Data1 As UShort = 0
+    Public Data2 As UShort = 0
+    Public Data3 As UShort = 0
+    Public Data4 As UShort = 0
+    Public Data5 As UShort = 0
     Public ipAddress As String = "192.168.0.100"
     Public tcpPort As Integer = 502
     Public slaveID As Byte = 10
@@ -117,7 +117,7 @@ Module ReadValue1
                 Case System.Net.Sockets.SocketError.AddressNotAvailable
                     ExceptionMessage = ("Requested Remote Ip address/Port Not Valid  10049")
                     ' MsgBox blocks the calling thread until the user dismisses it.
-                    MsgBox("The Requested Remote Ip/Port " & ipAddress & ":" & tcpPort & " Is Not Available" & Chr(13) & "Make sure Device on and Connected to Network." & Chr(13) & " Make sure Settings, Ip Address/Port is correct.  10049")
+                    MsgBox("The Requested Remote Ip/Port " & ipAddress & ":" & tcpPort & " Is Not Available" & vbCr & "Make sure Device on and Connected to Network." & vbCr & " Make sure Settings, Ip Address/Port is correct.  10049")
                 Case Else
                     ExceptionMessage = "Error occurred" & ex.SocketErrorCode
             End Select
@@ -140,21 +140,14 @@ Module ReadValue1
     End Function
     Friend Function GetIdName(ByVal RegisterValue As Integer) As String
 
-        Dim LowByte As String = ""
-        Dim High_Low_Byte As String = ""
         Dim Char_Id As String = ""
-        ReadRegisterValues("4209", "4")
+        ReadRegisterValues(4209, 4)
         For response As Integer = 0 To 3                        'Cycle through all the returned values.
             Dim value As UShort = ReturnedRegisters(response)   ' unload values form array
             ' Each register gives two characters, low byte first. For example, 0x4241 gives "AB",
             ' so the four registers give 8 characters.
             Dim bytes As Byte() = BitConverter.GetBytes(value)  ' this converts a 16 but value into two 8 bit bytes  
-            LowByte = CStr(bytes(0))
-            High_Low_Byte = CStr(ChrW(LowByte))
-            Char_Id = Char_Id & High_Low_Byte
-            LowByte = CStr(bytes(1))
-            High_Low_Byte = CStr(ChrW(LowByte))
-            Char_Id = Char_Id & High_Low_Byte
+            Char_Id = Char_Id & ChrW(bytes(0)) & ChrW(bytes(1))
 
         Next
         Return Char_Id
@@ -163,15 +156,11 @@ Module ReadValue1
     ''' Must follow a ReadRegisterValues call, which sets responseDataB: zeros when it failed.
     ''' </summary>
     Friend Function GetUnitIp(ByVal RegisterValue As Integer) As String
-        Dim LowByte As String = ""
         Dim Unit_Ip As String = ""
         For response As Integer = 1 To 2                        'Cycle through all the returned values.
             Dim value As UShort = responseDataB(response)       ' unload values form array
             Dim bytes As Byte() = BitConverter.GetBytes(value)  ' this converts a 16 but value into two 8 bit bytes  
-            LowByte = CStr(bytes(0))
-            Unit_Ip = Unit_Ip & LowByte & "."
-            LowByte = CStr(bytes(1))
-            Unit_Ip = Unit_Ip & LowByte
+            Unit_Ip = Unit_Ip & bytes(0) & "." & bytes(1)
             If response = 1 Then
                 Unit_Ip = Unit_Ip & "."
             End If
