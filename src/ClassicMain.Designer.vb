@@ -25,8 +25,8 @@ Partial Class ClassicMain
         Me.components = New System.ComponentModel.Container
         Me.Classic1GroupBox = New System.Windows.Forms.GroupBox
         Me.Classic2GroupBox = New System.Windows.Forms.GroupBox
-        Me.CL1AUG_TableLayoutPa = New System.Windows.Forms.TableLayoutPanel
-        Me.CL2AUG_TableLayoutPanelTableLayoutPanel = New System.Windows.Forms.TableLayoutPanel
+        Me.CL1AUX_TableLayoutPanel = New System.Windows.Forms.TableLayoutPanel
+        Me.CL2AUX_TableLayoutPanel = New System.Windows.Forms.TableLayoutPanel
         Me.C1Aux1Label = New System.Windows.Forms.Label
         Me.C1Aux2Label = New System.Windows.Forms.Label
         Me.C2Aux1Label = New System.Windows.Forms.Label
@@ -73,8 +73,8 @@ Partial Class ClassicMain
         Me.myTimer1 = New System.Windows.Forms.Timer(Me.components)
         Me.Classic1GroupBox.SuspendLayout()
         Me.Classic2GroupBox.SuspendLayout()
-        Me.CL1AUG_TableLayoutPa.SuspendLayout()
-        Me.CL2AUG_TableLayoutPanelTableLayoutPanel.SuspendLayout()
+        Me.CL1AUX_TableLayoutPanel.SuspendLayout()
+        Me.CL2AUX_TableLayoutPanel.SuspendLayout()
         CType(Me.TotWattsBox, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
@@ -97,7 +97,7 @@ Partial Class ClassicMain
         Me.Classic1GroupBox.Controls.Add(Me.C1Data6)
         Me.Classic1GroupBox.Controls.Add(Me.C1Data8)
         Me.Classic1GroupBox.Controls.Add(Me.C1Data7)
-        Me.Classic1GroupBox.Controls.Add(Me.CL1AUG_TableLayoutPa)
+        Me.Classic1GroupBox.Controls.Add(Me.CL1AUX_TableLayoutPanel)
         Me.Classic1GroupBox.Controls.Add(Me.TotWattsBox)
         Me.Classic1GroupBox.ForeColor = System.Drawing.Color.Navy
         Me.Classic1GroupBox.Location = New System.Drawing.Point(6, 3)
@@ -127,7 +127,7 @@ Partial Class ClassicMain
         Me.Classic2GroupBox.Controls.Add(Me.C2L7)
         Me.Classic2GroupBox.Controls.Add(Me.C2Data7)
         Me.Classic2GroupBox.Controls.Add(Me.AUXC2Label)
-        Me.Classic2GroupBox.Controls.Add(Me.CL2AUG_TableLayoutPanelTableLayoutPanel)
+        Me.Classic2GroupBox.Controls.Add(Me.CL2AUX_TableLayoutPanel)
         Me.Classic2GroupBox.ForeColor = System.Drawing.Color.Navy
         Me.Classic2GroupBox.Location = New System.Drawing.Point(360, 3)
         Me.Classic2GroupBox.Name = "Classic2GroupBox"
@@ -135,31 +135,31 @@ Partial Class ClassicMain
         Me.Classic2GroupBox.TabStop = False
         Me.Classic2GroupBox.Text = "Classic 2"
         '
-        'CL1AUG_TableLayoutPa
+        'CL1AUX_TableLayoutPanel
         '
-        Me.CL1AUG_TableLayoutPa.ColumnCount = 2
-        Me.CL1AUG_TableLayoutPa.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 50.0!))
-        Me.CL1AUG_TableLayoutPa.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 50.0!))
-        Me.CL1AUG_TableLayoutPa.Controls.Add(Me.C1Aux1Label, 0, 0)
-        Me.CL1AUG_TableLayoutPa.Controls.Add(Me.C1Aux2Label, 1, 0)
-        Me.CL1AUG_TableLayoutPa.Location = New System.Drawing.Point(216, 28)
-        Me.CL1AUG_TableLayoutPa.Name = "CL1AUG_TableLayoutPa"
-        Me.CL1AUG_TableLayoutPa.RowCount = 1
-        Me.CL1AUG_TableLayoutPa.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
-        Me.CL1AUG_TableLayoutPa.Size = New System.Drawing.Size(128, 16)
+        Me.CL1AUX_TableLayoutPanel.ColumnCount = 2
+        Me.CL1AUX_TableLayoutPanel.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 50.0!))
+        Me.CL1AUX_TableLayoutPanel.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 50.0!))
+        Me.CL1AUX_TableLayoutPanel.Controls.Add(Me.C1Aux1Label, 0, 0)
+        Me.CL1AUX_TableLayoutPanel.Controls.Add(Me.C1Aux2Label, 1, 0)
+        Me.CL1AUX_TableLayoutPanel.Location = New System.Drawing.Point(216, 28)
+        Me.CL1AUX_TableLayoutPanel.Name = "CL1AUX_TableLayoutPanel"
+        Me.CL1AUX_TableLayoutPanel.RowCount = 1
+        Me.CL1AUX_TableLayoutPanel.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
+        Me.CL1AUX_TableLayoutPanel.Size = New System.Drawing.Size(128, 16)
         '
-        'CL2AUG_TableLayoutPanelTableLayoutPanel
+        'CL2AUX_TableLayoutPanel
         '
-        Me.CL2AUG_TableLayoutPanelTableLayoutPanel.ColumnCount = 2
-        Me.CL2AUG_TableLayoutPanelTableLayoutPanel.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 50.0!))
-        Me.CL2AUG_TableLayoutPanelTableLayoutPanel.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 50.0!))
-        Me.CL2AUG_TableLayoutPanelTableLayoutPanel.Controls.Add(Me.C2Aux1Label, 0, 0)
-        Me.CL2AUG_TableLayoutPanelTableLayoutPanel.Controls.Add(Me.C2Aux2Label, 1, 0)
-        Me.CL2AUG_TableLayoutPanelTableLayoutPanel.Location = New System.Drawing.Point(278, 62)
-        Me.CL2AUG_TableLayoutPanelTableLayoutPanel.Name = "CL2AUG_TableLayoutPanelTableLayoutPanel"
-        Me.CL2AUG_TableLayoutPanelTableLayoutPanel.RowCount = 1
-        Me.CL2AUG_TableLayoutPanelTableLayoutPanel.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
-        Me.CL2AUG_TableLayoutPanelTableLayoutPanel.Size = New System.Drawing.Size(66, 16)
+        Me.CL2AUX_TableLayoutPanel.ColumnCount = 2
+        Me.CL2AUX_TableLayoutPanel.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 50.0!))
+        Me.CL2AUX_TableLayoutPanel.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 50.0!))
+        Me.CL2AUX_TableLayoutPanel.Controls.Add(Me.C2Aux1Label, 0, 0)
+        Me.CL2AUX_TableLayoutPanel.Controls.Add(Me.C2Aux2Label, 1, 0)
+        Me.CL2AUX_TableLayoutPanel.Location = New System.Drawing.Point(278, 62)
+        Me.CL2AUX_TableLayoutPanel.Name = "CL2AUX_TableLayoutPanel"
+        Me.CL2AUX_TableLayoutPanel.RowCount = 1
+        Me.CL2AUX_TableLayoutPanel.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
+        Me.CL2AUX_TableLayoutPanel.Size = New System.Drawing.Size(66, 16)
         '
         'C1Aux1Label
         '
@@ -480,8 +480,8 @@ Partial Class ClassicMain
         Me.Name = "ClassicMain"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.Text = "Classic Status Monitor"
-        Me.CL1AUG_TableLayoutPa.ResumeLayout(False)
-        Me.CL2AUG_TableLayoutPanelTableLayoutPanel.ResumeLayout(False)
+        Me.CL1AUX_TableLayoutPanel.ResumeLayout(False)
+        Me.CL2AUX_TableLayoutPanel.ResumeLayout(False)
         Me.Classic1GroupBox.ResumeLayout(False)
         Me.Classic2GroupBox.ResumeLayout(False)
         CType(Me.TotWattsBox, System.ComponentModel.ISupportInitialize).EndInit()
@@ -490,8 +490,8 @@ Partial Class ClassicMain
     End Sub
     Friend WithEvents Classic1GroupBox As System.Windows.Forms.GroupBox
     Friend WithEvents Classic2GroupBox As System.Windows.Forms.GroupBox
-    Friend WithEvents CL1AUG_TableLayoutPa As System.Windows.Forms.TableLayoutPanel
-    Friend WithEvents CL2AUG_TableLayoutPanelTableLayoutPanel As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents CL1AUX_TableLayoutPanel As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents CL2AUX_TableLayoutPanel As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents C1Aux1Label As System.Windows.Forms.Label
     Friend WithEvents C1Aux2Label As System.Windows.Forms.Label
     Friend WithEvents C2Aux1Label As System.Windows.Forms.Label

@@ -46,8 +46,8 @@ Public Class ClassicMain
         If r.Length <> 24 Then Return False
         ReadValue1.Display_BatVoltValue = (r(0) / 10).ToString("0.0")
         ReadValue1.Display_ChargStageValue = ReadValue1.ChargeState(r(5) >> 8)
-        ReadValue1.Display_Aug1Value = If((r(15) And &H4000) <> 0, "On", "Off")
-        ReadValue1.Display_Aug2Value = If((r(15) And &H8000) <> 0, "On", "Off")
+        ReadValue1.Display_Aux1Value = If((r(15) And &H4000) <> 0, "On", "Off")
+        ReadValue1.Display_Aux2Value = If((r(15) And &H8000) <> 0, "On", "Off")
         watts(classic) = r(4)
         labels(0).Text = ReadValue1.Display_BatVoltValue
         labels(1).Text = (r(1) / 10).ToString("0.0")
@@ -57,8 +57,8 @@ Public Class ClassicMain
         labels(5).Text = ReadValue1.Display_ChargStageValue
         labels(6).Text = r(10)
         labels(7).Text = String.Format("{0}:{1:00}:{2:00}", r(23) \ 3600, r(23) \ 60 Mod 60, r(23) Mod 60)
-        labels(8).Text = ReadValue1.Display_Aug1Value
-        labels(9).Text = ReadValue1.Display_Aug2Value
+        labels(8).Text = ReadValue1.Display_Aux1Value
+        labels(9).Text = ReadValue1.Display_Aux2Value
         Return True
     End Function
 

@@ -80,7 +80,7 @@ Public Class ClassicSettings
         If My.Settings.CL1Show_KwhDay_Check = True Then ClassicMain.C1Data4.Visible = True : ClassicMain.C1L4.Visible = True Else ClassicMain.C1Data4.Visible = False : ClassicMain.C1L4.Visible = False
         If My.Settings.CL1AmpHours_Day_Check = True Then ClassicMain.C1Data5.Visible = True : ClassicMain.C1L5.Visible = True Else ClassicMain.C1Data5.Visible = False : ClassicMain.C1L5.Visible = False
         If My.Settings.CL1Charge_Status_Check = True Then ClassicMain.ChargeStateLabel.Visible = True Else ClassicMain.ChargeStateLabel.Visible = False
-        If My.Settings.CL1AUX_Check = True Then ClassicMain.CL1AUG_TableLayoutPa.Visible = True : ClassicMain.AUXLabel1.Visible = True Else ClassicMain.CL1AUG_TableLayoutPa.Visible = False : ClassicMain.AUXLabel1.Visible = False
+        If My.Settings.CL1AUX_Check = True Then ClassicMain.CL1AUX_TableLayoutPanel.Visible = True : ClassicMain.AUXLabel1.Visible = True Else ClassicMain.CL1AUX_TableLayoutPanel.Visible = False : ClassicMain.AUXLabel1.Visible = False
         If My.Settings.CL1Float_Time_Check = True Then ClassicMain.C1Data6.Visible = True : ClassicMain.C1L6.Visible = True Else ClassicMain.C1Data6.Visible = False : ClassicMain.C1L6.Visible = False
 
         ' CL18_Unused_Check controls the total-watts box, matching its "Show_Total Watts" caption.
@@ -98,7 +98,7 @@ Public Class ClassicSettings
         If My.Settings.CL2Show_KwhDay_Check = True Then ClassicMain.C2Data4.Visible = True : ClassicMain.C2L4.Visible = True Else ClassicMain.C2Data4.Visible = False : ClassicMain.C2L4.Visible = False
         If My.Settings.CL2AmpHours_Day_Check = True Then ClassicMain.C2Data5.Visible = True : ClassicMain.C2L5.Visible = True Else ClassicMain.C2Data5.Visible = False : ClassicMain.C2L5.Visible = False
 
-        If My.Settings.CL2AUX_Check = True Then ClassicMain.CL2AUG_TableLayoutPanelTableLayoutPanel.Visible = True : ClassicMain.AUXC2Label.Visible = True Else ClassicMain.CL2AUG_TableLayoutPanelTableLayoutPanel.Visible = False : ClassicMain.AUXC2Label.Visible = False
+        If My.Settings.CL2AUX_Check = True Then ClassicMain.CL2AUX_TableLayoutPanel.Visible = True : ClassicMain.AUXC2Label.Visible = True Else ClassicMain.CL2AUX_TableLayoutPanel.Visible = False : ClassicMain.AUXC2Label.Visible = False
 
         If My.Settings.CL2Float_Time_Check = True Then ClassicMain.C2Data6.Visible = True : ClassicMain.C2L6.Visible = True Else ClassicMain.C2Data6.Visible = False : ClassicMain.C2L6.Visible = False
         If My.Settings.CL2_TempBat_Checked = True Then ClassicMain.C2Data7.Visible = True : ClassicMain.C2L7.Visible = True Else ClassicMain.C2Data7.Visible = False : ClassicMain.C2L7.Visible = False

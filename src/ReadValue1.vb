@@ -35,8 +35,8 @@ Module ReadValue1
     Public responseData2() As UShort
     Public Display_BatVoltValue As String
     Public Display_ChargStageValue As String
-    Public Display_Aug1Value As String
-    Public Display_Aug2Value As String
+    Public Display_Aux1Value As String
+    Public Display_Aux2Value As String
     Public Classic1_Ip As String
     Public Classic1_Port As String
     Public Classic1_Name As String
